@@ -151,10 +151,8 @@ Public Class FormMain
     ' The normal force exerted by the ramp on the particle is given by the following formula. Remember that mass and g are a single
     ' This normal force has to be greater than zero and stays positive as long as g is not too big and theta is small enough
     Private Function NormalForce(t As Single) As Single
-        Dim nf As Single
         ' At t = 0 this is m(-g + 2g) = mg, which is 9.81 N for 1 kg.
-        nf = mass * (2 * k ^ 2 * r0 * Sinh(k * t) - g * Cosh(k * t) + 2 * g * Cos(k * t))
-        Return nf
+        Return mass * (2 * k ^ 2 * r0 * Sinh(k * t) - g * Cosh(k * t) + 2 * g * Cos(k * t))
     End Function
 
     ' On a timer tick, update the ramp and the particle.
